@@ -96,4 +96,23 @@ Public Class SetupForm
         End If
     End Sub
 
+    '' Registry key under HKEY_CURRENT_USER that holds the settings
+    Private Const RegistryKeyName As String = "Software\BuhtaWM"
+
+    Private Sub LoadValueFromRegistry(ByVal name As String, ByRef value As String, ByVal defaultValue As String)
+        Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(RegistryKeyName)
+            If key Is Nothing Then
+                value = defaultValue
+            Else
+                value = key.GetValue(name, defaultValue).ToString()
+            End If
+        End Using
+    End Sub
+
+    Private Sub StoreValueToRegistry(ByVal name As String, ByVal value As String)
+        Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(RegistryKeyName)
+            key.SetValue(name, value)
+        End Using
+    End Sub
+
 End Class
